@@ -961,9 +961,8 @@ namespace dotnet_cs
 		
 		private void TrackBar4_Scroll(object sender, System.EventArgs e)
 		{
-			// The slider's range is 0 to 255 with the default minimum of 0, so its value is never
-			// negative and the cast to uint can't wrap.
-			skinEngine1.ChangeSkinHueNet((uint)TrackBar4.Value);
+			// The slider's range is 0 to 255, and its value goes to the engine unchanged.
+			skinEngine1.ChangeSkinHueNet(TrackBar4.Value);
 		}
 		
 		private void button1_Click(object sender, System.EventArgs e)
