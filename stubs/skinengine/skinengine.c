@@ -4,7 +4,7 @@
  * only writes one line, "skinengine: <Function>" and its argument where it has one, to
  * standard error, or appends it to the file named by SKINENGINE_TRACE when that is set.
  * It accepts no key as a licence: every key is treated as unlicensed and only goes to the trace.
- * Built by build.sh into libskinengine.so, which Mono loads for DllImport("skinengine.dll").
+ * The Makefile beside it builds libskinengine.so, which Mono loads for DllImport("skinengine.dll").
  */
 #include <stdio.h>
 #include <stdlib.h>

@@ -17,7 +17,7 @@ namespace SkinEngine.Tests
 		/// Presses a key on a control as the message loop delivers it: pre-processing first
 		/// (dialog keys such as Enter and Escape), then the control's own window procedure.
 		/// </summary>
-		internal static void Press(Control control, Keys key)
+		static void Press(Control control, Keys key)
 		{
 			Message m = Message.Create(control.Handle, 0x100, (IntPtr)key, IntPtr.Zero);
 			if (!control.PreProcessMessage(ref m))
@@ -30,7 +30,7 @@ namespace SkinEngine.Tests
 		/// Once a modal dialog is open, types text into its focused field (when text is given)
 		/// and presses the key.
 		/// </summary>
-		internal static void Answer(string text, Keys key)
+		static void Answer(string text, Keys key)
 		{
 			var timer = new Timer { Interval = 50 };
 			timer.Tick += delegate
