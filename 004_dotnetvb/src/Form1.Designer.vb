@@ -364,7 +364,7 @@ Partial Class Form1
         'listView2
         '
         Me.listView2.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.columnHeader1, Me.columnHeader2})
-        Me.listView2.Items.AddRange(New System.Windows.Forms.ListViewItem() {listViewItem25, listViewItem26, listViewItem27, listViewItem28, listViewItem29, listViewItem30, listViewItem31})
+        Me.listView2.Items.AddRange(New System.Windows.Forms.ListViewItem() {listViewItem23, listViewItem24, listViewItem25, listViewItem26, listViewItem27, listViewItem28, listViewItem29, listViewItem30, listViewItem31, listViewItem32})
         Me.listView2.LargeImageList = Me.imageList1
         Me.listView2.Location = New System.Drawing.Point(504, 226)
         Me.listView2.Name = "listView2"

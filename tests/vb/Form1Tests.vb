@@ -56,6 +56,8 @@ Public Class Form1Tests
             Assert.True(form.Visible)
             Assert.Equal("SkinEngine VB.NET", form.Text)
             Assert.Equal(31, form.Controls.Count)
+            ' Each list view item that the designer declares is shown in one of the two lists.
+            Assert.Equal(10, DirectCast(form.Controls("listView2"), ListView).Items.Count)
             Assert.Equal(New String() {
                 "skinengine: InitSkinEngine",
                 "skinengine: LoadSkinFromFile ..\\skins\\aqua.skin",
