@@ -5,8 +5,8 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 case "${1:-}" in
-	cs) project=001_dotnetcs/src/dotnetcs.csproj; program=001_dotnetcs/src/bin/Debug/net48/dotnetcs.exe ;;
-	vb) project=004_dotnetvb/src/dotnetvb.vbproj; program=004_dotnetvb/src/bin/Debug/net48/dotnetvb.exe ;;
+	cs) project=dotnet_cs/dotnetcs.csproj; program=dotnet_cs/bin/Debug/net48/dotnetcs.exe ;;
+	vb) project=dotnet_vb/dotnetvb.vbproj; program=dotnet_vb/bin/Debug/net48/dotnetvb.exe ;;
 	*) echo "usage: $0 cs|vb" >&2; exit 2 ;;
 esac
 make -s -C stubs/skinengine
