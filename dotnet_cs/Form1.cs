@@ -969,8 +969,7 @@ namespace dotnet_cs
 		{
 			// Each click opens another modeless window with no owner. Show returns at once, so
 			// several can be open together.
-			Form2 newFormNet = new Form2();
-			newFormNet.Show();
+			new Form2().Show();
 		}
 	}
 }
